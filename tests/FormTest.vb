@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports System.Text
-
 ' WinForms under Mono crashes when forms are made on parallel threads.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
