@@ -176,7 +176,7 @@ Public Class Form1
                 ' The third row shows slots 1 to 10 only. The current user in slot 0 reaches a
                 ' banner only after the saved file is loaded again.
                 For i = 1 To 10
-                    TextBoxCODE.Text = TextBoxCODE.Text & "<TD><a href=""" & tmp_data(i).url & """ target=""_blank""><img name=""nl2"" src=""nl2.gif"" width=""24"" height=""11"" border=""0"" alt=""" & tmp_data(i).name & """ style=""margin:0px;""></a></TD>" & vbCrLf
+                    TextBoxCODE.Text = TextBoxCODE.Text & "<TD><a href=""" & System.Web.HttpUtility.HtmlAttributeEncode(tmp_data(i).url) & """ target=""_blank""><img name=""nl2"" src=""nl2.gif"" width=""24"" height=""11"" border=""0"" alt=""" & System.Web.HttpUtility.HtmlAttributeEncode(tmp_data(i).name) & """ style=""margin:0px;""></a></TD>" & vbCrLf
                 Next
                 TextBoxCODE.Text = TextBoxCODE.Text & "</TR></TABLE>" & vbCrLf
 

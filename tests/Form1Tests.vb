@@ -59,6 +59,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub RegisterWritesTheBannerTableAndMovesSharersDown()
         Dim sharers = Enumerable.Range(1, 10).Select(Function(i) {"サイト" & i, "http://site" & i & ".example/"}).ToArray()
+        sharers(0) = {"<b>""A&B""</b>", "http://site1.example/?a=1&b=2"}
         WriteUrlIni(sharers.SelectMany(Function(pair) pair).ToArray())
         Dim title = New String("題"c, 50)
         Dim url = "http://me.example/" & New String("a"c, 82)
@@ -70,7 +71,7 @@ Public Class Form1Tests
         Assert.StartsWith("<TABLE BORDER=""0"" cellpadding=""0"" cellspacing=""0"" width=""240"" height=""82""><TR>" & vbCrLf & "<TD><a href=""http://financehub.example/""", code(0))
         Assert.Equal(11, code(0).Split({"src=""nl2.gif"" width=""24"" height=""11"""}, StringSplitOptions.None).Length)
         Assert.Equal("<TD COLSPAN=""10""><a href=""./netlink.zip""><img name=""nl1"" src=""nl1.gif"" width=""240"" height=""60"" border=""0"" alt=""アクセスアップにネットリンク！今すぐダウンロード！！"" style=""margin:0px;""></a></TD>" & vbCrLf, code(1))
-        Assert.Equal(String.Concat(sharers.Select(Function(pair) Cell(pair(0), pair(1)))) & "</TR></TABLE>" & vbCrLf, code(2))
+        Assert.Equal(Cell("&lt;b>&quot;A&amp;B&quot;&lt;/b>", "http://site1.example/?a=1&amp;b=2") & String.Concat(sharers.Skip(1).Select(Function(pair) Cell(pair(0), pair(1)))) & "</TR></TABLE>" & vbCrLf, code(2))
 
         Dim expected = {title, url}.Concat(sharers.Take(9).SelectMany(Function(pair) pair))
         Assert.Equal(expected, File.ReadAllLines("url.ini", ShiftJis))
