@@ -12,7 +12,8 @@ Public Class Form2
 
     Public Sub VisitLink()
         Try
-
+            ' Change the color of the link text by setting LinkVisited
+            ' to True.
             ' Set before launching, so the link shows as visited even if the browser fails to
             ' open.
             LinkLabel1.LinkVisited = True
@@ -21,9 +22,6 @@ Public Class Form2
         Catch
             MessageBox.Show("エラーが発生しました。", "NETLINK")
         End Try
-        ' Change the color of the link text by setting LinkVisited
-        ' to True.
-
     End Sub
 
 End Class
